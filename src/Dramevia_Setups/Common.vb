@@ -1,0 +1,15 @@
+Namespace Dramevia_Setups
+
+Module Common
+    Public Dramevia_Body As String = "Main"
+    Public pathToExeFile As String = "C:\DrameviaOS\"
+    Public testPath As String = pathToExeFile & "core.bin"
+    Public MyMusic As String = "mymusic\"
+    ''' <summary>
+    ''' This gives "C:\DrameviaOS\core.binmymusic\".
+    ''' </summary>
+    Public current_path As String = testPath & MyMusic
+    Public mp3 As String = "ga.mp3"
+End Module
+
+End Namespace
