@@ -111,6 +111,10 @@ Module user_control
         Return function_getdirty_valrective
     End Function
 
+    Function setdirty() As Boolean
+        Return function_setdirty_valrective
+    End Function
+
     Function getdirtytrue() As Boolean
         Dim user As Boolean
         ' getusername reads the file again on every call.
