@@ -10,25 +10,30 @@ Public Class UserControlTests
     End Sub
 
     <Fact>
-    Sub Fields_are_filled_from_the_first_line_of_the_users_file()
+    Sub Fields_are_filled_from_the_users_file()
         Assert.Equal("alicewonder", user_control.getusername())
-        Assert.Equal("e", user_control.getpass())
+        Assert.Equal("secretpw", user_control.getpass())
         Assert.Equal("alicewonder", user_control.current_user)
-        Assert.Equal("e", user_control.current_user_pass)
+        Assert.Equal("secretpw", user_control.current_user_pass)
         Assert.Equal("alicewonder".GetHashCode(), user_control.dirty_hash)
-        Assert.Equal("e".GetHashCode(), user_control.dirty_hash_2)
+        Assert.Equal("secretpw".GetHashCode(), user_control.dirty_hash_2)
         Assert.False(user_control.hash_dirty_usr)
         Assert.False(user_control.hash_dirty_pass)
         Assert.Equal(0, user_control.usr_password)
     End Sub
 
     <Fact>
-    Sub Reading_gives_Nothing_for_an_empty_file_or_a_short_first_line()
+    Sub Reading_gives_Nothing_for_an_empty_file_or_a_short_first_line_and_hashing_it_does_not_throw()
         UsersFile.Write()
         Assert.Null(user_control.getusername())
         Assert.Null(user_control.getpass())
+        Assert.Equal(0, user_control.dirty_revolution(user_control.getusername(), True))
+        Assert.Equal(0, user_control.dirty_revolution_2(user_control.getpass(), True))
+        Assert.False(user_control.getdirtytrue())
+        Assert.Equal(0, user_control.getpassdirtyinsight())
         UsersFile.Write("alicewonder", "password secretpw")
         Assert.Null(user_control.getusername())
+        Assert.Equal("secretpw", user_control.getpass())
         UsersFile.Write("key abcd")
         Assert.Equal("abcd", user_control.getusername())
         Assert.Null(user_control.getpass())
@@ -38,14 +43,16 @@ Public Class UserControlTests
     Sub Hashes_follow_the_flag_and_setdirty_gives_the_last_one()
         Assert.Equal("abc".GetHashCode(), user_control.dirty_revolution("abc", True))
         Assert.True(user_control.setdirty())
+        Assert.False(user_control.getdirtytrue())
+        Assert.Equal(0, user_control.getpassdirtyinsight())
+        UsersFile.Write("username " & "alicewonder".GetHashCode(), "password " & "secretpw".GetHashCode())
+        Assert.True(user_control.getdirtytrue())
+        Assert.Equal(-1, user_control.getpassdirtyinsight())
         Assert.Equal(False, user_control.dirty_revolution("abc", False))
         Assert.False(user_control.setdirty())
         Assert.Equal("abc".GetHashCode(), user_control.dirty_revolution_2("abc", True))
         Assert.Equal(False, user_control.dirty_revolution_2("abc", False))
         Assert.False(user_control.getdirtypermissions())
-        Assert.False(user_control.getdirtytrue())
-        Assert.Equal(0, user_control.getpassdirtyinsight())
-        Assert.Throws(Of NullReferenceException)(Sub() user_control.dirty_revolution(Nothing, True))
     End Sub
 
     <Fact>

@@ -22,8 +22,8 @@ Module user_control
     Public usr_password As Integer = getpassdirtyinsight
 
     Function dirty_revolution(ByVal usr As String, ByVal setdirty As Boolean)
-        ' A Nothing usr throws NullReferenceException here, before setdirty is looked at.
-        Dim currentHash As Integer = usr.GetHashCode()
+        ' A Nothing usr hashes to 0.
+        Dim currentHash As Integer = If(usr Is Nothing, 0, usr.GetHashCode())
         ' Records the last flag passed, whichever branch follows.
         function_setdirty_valrective = setdirty
         If setdirty = True Then
@@ -98,7 +98,7 @@ Module user_control
     End Function
 
     Function dirty_revolution_2(ByVal pass As String, ByVal setdirty As Boolean)
-        Dim currentHash_2 As Integer = pass.GetHashCode()
+        Dim currentHash_2 As Integer = If(pass Is Nothing, 0, pass.GetHashCode())
         If setdirty = True Then
             Return currentHash_2
         ElseIf setdirty = False Then
@@ -118,14 +118,14 @@ Module user_control
     Function getdirtytrue() As Boolean
         Dim user As Boolean
         ' getusername reads the file again on every call.
-        user = getusername.Equals(dirty_revolution(current_user, setdirty))
+        user = String.Equals(getusername, dirty_revolution(current_user, setdirty).ToString)
 
         Return user
     End Function
 
     Function getpassdirtyinsight() As Integer
         Dim pass As Integer
-        pass = (getpass.Equals(dirty_revolution_2(current_user_pass, setdirty)))
+        pass = (String.Equals(getpass, dirty_revolution_2(current_user_pass, setdirty).ToString))
 
         Return pass
     End Function
@@ -154,12 +154,11 @@ Module user_control
         Dim passwords_real As String
         Try
             Dim lines As String() = IO.File.ReadAllLines(Application.StartupPath & "\users.dramevia_os_2")
-            For Each line As String In lines
+            For Each line As String In lines.Skip(1)
                 passwords = line.Split(" ")(1)
-                ' Takes the single character at index 4 of that word. For "key abcdefg" this is
-                ' "e". A word shorter than five characters throws, which is caught and gives
-                ' Nothing.
-                passwords_real = passwords(4)
+                ' Takes the second word of the second line. For "password abcdefg" this is
+                ' "abcdefg". A file of one line gives Nothing.
+                passwords_real = passwords
                 Return passwords_real
             Next
 
