@@ -6,9 +6,9 @@ Module Common
     Public testPath As String = pathToExeFile & "core.bin"
     Public MyMusic As String = "mymusic\"
     ''' <summary>
-    ''' This gives "C:\DrameviaOS\core.binmymusic\".
+    ''' This gives "C:\DrameviaOS\mymusic\".
     ''' </summary>
-    Public current_path As String = testPath & MyMusic
+    Public current_path As String = pathToExeFile & MyMusic
     Public mp3 As String = "ga.mp3"
 End Module
 
