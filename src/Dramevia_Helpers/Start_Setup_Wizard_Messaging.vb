@@ -24,8 +24,7 @@ Module Start_Setup_Wizard_Messaging
     Sub Assess_Core_Messaging()
         Launcher.lbl_setup_new.Select()
         Launcher.lbl_setup_new.Text = "Assessing core"
-        ' vbOK equals 1, which MsgBox reads as OKCancel. The result is not checked.
-        MsgBox(message_op.ToString, vbOK, caption.ToString)
+        MsgBox(message_op.ToString, vbOKOnly, caption.ToString)
 
     End Sub
 
@@ -34,7 +33,7 @@ Module Start_Setup_Wizard_Messaging
         Launcher.lbl_setup_new.Text = "Finished"
 
         ' The label reads "Finished" while the box is open and changes only after it closes.
-        MsgBox(message_la.ToString, vbOK, caption.ToString)
+        MsgBox(message_la.ToString, vbOKOnly, caption.ToString)
         Launcher.lbl_setup_new.Text = "Ready to boot!"
 
     End Sub
