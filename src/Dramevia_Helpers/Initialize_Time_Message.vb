@@ -11,7 +11,7 @@ Module Initialize_Time_Message
     Sub TimeApp_setup()
 
         ' invoke a messagebox.
-        MsgBox(message_TimeApp_setup.ToString, vbOKOnly, Caption_TimeApp_setup.ToString)
+        MsgBox(Message_TimeApp_setup, vbOKOnly, Caption_TimeApp_setup)
 
     End Sub
 

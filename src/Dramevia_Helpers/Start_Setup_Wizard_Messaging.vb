@@ -14,7 +14,7 @@ Module Start_Setup_Wizard_Messaging
     Sub Run_Setup_Message()
         ' MsgBox is modal, so Timer1 starts only after the user closes the box. 1700 ms is 1.7
         ' seconds per tick.
-        MsgBox(message.ToString, vbOKOnly, caption.ToString)
+        MsgBox(message, vbOKOnly, caption)
         Launcher.Timer1.Interval = 1700
         Launcher.Timer1.Start()
         Launcher.lbl_logos.Select()
@@ -24,7 +24,7 @@ Module Start_Setup_Wizard_Messaging
     Sub Assess_Core_Messaging()
         Launcher.lbl_setup_new.Select()
         Launcher.lbl_setup_new.Text = "Assessing core"
-        MsgBox(message_op.ToString, vbOKOnly, caption.ToString)
+        MsgBox(message_op, vbOKOnly, caption)
 
     End Sub
 
@@ -33,7 +33,7 @@ Module Start_Setup_Wizard_Messaging
         Launcher.lbl_setup_new.Text = "Finished"
 
         ' The label reads "Finished" while the box is open and changes only after it closes.
-        MsgBox(message_la.ToString, vbOKOnly, caption.ToString)
+        MsgBox(message_la, vbOKOnly, caption)
         Launcher.lbl_setup_new.Text = "Ready to boot!"
 
     End Sub
