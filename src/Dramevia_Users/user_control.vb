@@ -116,18 +116,12 @@ Module user_control
     End Function
 
     Function getdirtytrue() As Boolean
-        Dim user As Boolean
         ' getusername reads the file again on every call.
-        user = String.Equals(getusername, dirty_revolution(current_user, setdirty).ToString)
-
-        Return user
+        Return String.Equals(getusername, dirty_revolution(current_user, setdirty).ToString)
     End Function
 
     Function getpassdirtyinsight() As Integer
-        Dim pass As Integer
-        pass = (String.Equals(getpass, dirty_revolution_2(current_user_pass, setdirty).ToString))
-
-        Return pass
+        Return String.Equals(getpass, dirty_revolution_2(current_user_pass, setdirty).ToString)
     End Function
 
     Function getusername()
@@ -150,16 +144,14 @@ Module user_control
     End Function
 
     Function getpass()
-        Dim passwords As String
-        Dim passwords_real As String
+        Dim password As String
         Try
             Dim lines As String() = IO.File.ReadAllLines(Application.StartupPath & "\users.dramevia_os_2")
             For Each line As String In lines.Skip(1)
-                passwords = line.Split(" ")(1)
+                password = line.Split(" ")(1)
                 ' Takes the second word of the second line. For "password abcdefg" this is
                 ' "abcdefg". A file of one line gives Nothing.
-                passwords_real = passwords
-                Return passwords_real
+                Return password
             Next
 
         Catch ex As Exception
