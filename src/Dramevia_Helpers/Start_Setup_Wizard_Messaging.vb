@@ -3,11 +3,11 @@ Module Start_Setup_Wizard_Messaging
 
     ' Shared Words:
     Dim additionals As String = "Dramevia.Console Core 0.1"
-    Dim additt_two As String = "Desktop Reconstructor v. 1.0"
+    Dim additionals_two As String = "Desktop Reconstructor v. 1.0"
 
     ' Message Body Request:
     Private message As String = ">> Projects/Programms to initiate:" & vbCrLf & "Boot.vb (Module)" & vbCrLf & "Launcher.vb" & vbCrLf & "Desktop1080.vb" & vbCrLf & "Desktop_0.vb" & vbCrLf & "Debug1.vb"
-    Private message_op As String = ">> OS protected references to " & vbCrLf & ">> " & additionals & vbCrLf & ">> " & additt_two & "." & vbCrLf & vbCrLf & "$Assertion" & "." & vbCrLf & "η∂" & vbCrLf & "Visual Basic" & "." & vbCrLf & "μc" & vbCrLf & "Object Oriented Communication" & vbCrLf & "vs." & vbCrLf & "$Language compatibilty" & "." & vbCrLf & "~VB;" & vbCrLf & "θ<>:;" & vbCrLf & "♃,♂" & vbCrLf & "Windows Form with no controls."
+    Private message_op As String = ">> OS protected references to " & vbCrLf & ">> " & additionals & vbCrLf & ">> " & additionals_two & "." & vbCrLf & vbCrLf & "$Assertion" & "." & vbCrLf & "η∂" & vbCrLf & "Visual Basic" & "." & vbCrLf & "μc" & vbCrLf & "Object Oriented Communication" & vbCrLf & "vs." & vbCrLf & "$Language compatibilty" & "." & vbCrLf & "~VB;" & vbCrLf & "θ<>:;" & vbCrLf & "♃,♂" & vbCrLf & "Windows Form with no controls."
     Private message_la As String = "Launcher was the only programm or function in this solution that was needed"
     Dim caption As String = "Consciousness Remains"
 
